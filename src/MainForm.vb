@@ -8,13 +8,10 @@ Partial Public Class MainForm
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.BanTextBox = New System.Windows.Forms.TextBox
         Me.KumiTextBox = New System.Windows.Forms.TextBox
-        Me.leftRaftingContainer = New System.Windows.Forms.RaftingContainer
-        Me.rightRaftingContainer = New System.Windows.Forms.RaftingContainer
-        Me.topRaftingContainer = New System.Windows.Forms.RaftingContainer
+        Me.topRaftingContainer = New System.Windows.Forms.ToolStripPanel
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.ファイルToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.bottomRaftingContainer = New System.Windows.Forms.RaftingContainer
         Me.ComboSelector = New System.Windows.Forms.ComboBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
@@ -125,12 +122,8 @@ Partial Public Class MainForm
         Me.Label84 = New System.Windows.Forms.Label
         Me.SET11 = New System.Windows.Forms.TextBox
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.leftRaftingContainer, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.rightRaftingContainer, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.topRaftingContainer, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.topRaftingContainer.SuspendLayout()
         Me.MenuStrip1.SuspendLayout()
-        CType(Me.bottomRaftingContainer, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -163,16 +156,6 @@ Partial Public Class MainForm
         Me.KumiTextBox.TabIndex = 2
         Me.KumiTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'leftRaftingContainer
-        '
-        Me.leftRaftingContainer.Dock = System.Windows.Forms.DockStyle.Left
-        Me.leftRaftingContainer.Name = "leftRaftingContainer"
-        '
-        'rightRaftingContainer
-        '
-        Me.rightRaftingContainer.Dock = System.Windows.Forms.DockStyle.Right
-        Me.rightRaftingContainer.Name = "rightRaftingContainer"
-        '
         'topRaftingContainer
         '
         Me.topRaftingContainer.Controls.Add(Me.MenuStrip1)
@@ -186,7 +169,6 @@ Partial Public Class MainForm
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Padding = New System.Windows.Forms.Padding(6, 2, 0, 2)
-        Me.MenuStrip1.Raft = System.Windows.Forms.RaftingSides.Top
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
         '
@@ -195,20 +177,12 @@ Partial Public Class MainForm
         Me.ファイルToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1})
         Me.ファイルToolStripMenuItem.Image = My.Resources.MyResources.File00031
         Me.ファイルToolStripMenuItem.Name = "ファイルToolStripMenuItem"
-        Me.ファイルToolStripMenuItem.SettingsKey = "MainForm.ファイルToolStripMenuItem"
         Me.ファイルToolStripMenuItem.Text = "ファイル(&F)"
         '
         'ToolStripMenuItem1
         '
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.SettingsKey = "MainForm.ToolStripMenuItem1"
         Me.ToolStripMenuItem1.Text = "New Year greeting postcard number check System の終了(&X)"
-        '
-        'bottomRaftingContainer
-        '
-        Me.bottomRaftingContainer.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.bottomRaftingContainer.Margin = New System.Windows.Forms.Padding(0, 1, 0, 0)
-        Me.bottomRaftingContainer.Name = "bottomRaftingContainer"
         '
         'ComboSelector
         '
@@ -245,7 +219,7 @@ Partial Public Class MainForm
         Me.Button1.Font = New System.Drawing.Font("MS UI Gothic", 36.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Button1.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
         Me.Button1.Location = New System.Drawing.Point(309, 129)
-        Me.Button1.MouseOverBackColor = System.Drawing.SystemColors.GradientActiveCaption
+        Me.Button1.FlatAppearance.MouseOverBackColor = System.Drawing.SystemColors.GradientActiveCaption
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(253, 112)
         Me.Button1.TabIndex = 10
@@ -1530,10 +1504,7 @@ Partial Public Class MainForm
         Me.Controls.Add(Me.ComboSelector)
         Me.Controls.Add(Me.KumiTextBox)
         Me.Controls.Add(Me.BanTextBox)
-        Me.Controls.Add(Me.leftRaftingContainer)
-        Me.Controls.Add(Me.rightRaftingContainer)
         Me.Controls.Add(Me.topRaftingContainer)
-        Me.Controls.Add(Me.bottomRaftingContainer)
         Me.Controls.Add(Me.Label54)
         Me.Controls.Add(Me.Label70)
         Me.Controls.Add(Me.PictureBox1)
@@ -1542,13 +1513,9 @@ Partial Public Class MainForm
         Me.Name = "MainForm"
         Me.Text = "New Year greeting postcard number check System"
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.leftRaftingContainer, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.rightRaftingContainer, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.topRaftingContainer, System.ComponentModel.ISupportInitialize).EndInit()
         Me.topRaftingContainer.ResumeLayout(False)
         Me.topRaftingContainer.PerformLayout()
         Me.MenuStrip1.ResumeLayout(False)
-        CType(Me.bottomRaftingContainer, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.ResumeLayout(False)
