@@ -126,13 +126,13 @@ Partial Public Class MainForm
     Friend WithEvents Label86 As System.Windows.Forms.Label
     Friend WithEvents SecondPrizeNumber As System.Windows.Forms.TextBox
     Friend WithEvents Label85 As System.Windows.Forms.Label
-    Friend WithEvents FirstPrizeNumber As System.Windows.Forms.TextBox
+    Friend WithEvents FirstPrizeNumberB As System.Windows.Forms.TextBox
     Friend WithEvents Label84 As System.Windows.Forms.Label
     Friend WithEvents FourthPrizeNumberB As System.Windows.Forms.TextBox
     Friend WithEvents FourthPrizeNumberC As System.Windows.Forms.TextBox
     Friend WithEvents FourthPrizeNumberA As System.Windows.Forms.TextBox
     Friend WithEvents Label87 As System.Windows.Forms.Label
     Friend WithEvents ThirdPrizeNumberA As System.Windows.Forms.TextBox
-    Friend WithEvents SET11 As System.Windows.Forms.TextBox
+    Friend WithEvents FirstPrizeNumberA As System.Windows.Forms.TextBox
 
 End Class

@@ -14,7 +14,7 @@ Partial Public Class MainForm
         If BanTextBox.Text = "" Or ComboSelector.Text = "" Or KumiTextBox.Text = "" Then
             MessageBox.Show("番号の入力を確認してください", "番号確認", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
-        ElseIf BanTextBox.Text = FirstPrizeNumber.Text Or BanTextBox.Text = SET11.Text Then
+        ElseIf BanTextBox.Text = FirstPrizeNumberB.Text Or BanTextBox.Text = FirstPrizeNumberA.Text Then
             RichNotes.Text = ""
             RichNotes.Text = "1等に当選しました。わくわくハワイ旅行、にこにこ国内旅行、ノートパソコン、DVDレコーダー＋ホームシアターセット、デジタルビデオカメラ＋プリンタセットの８点の中から１点をお選びいただきます。"
             MsgBox("おめでとうございます。この番号は1等に当選しています。")

@@ -118,9 +118,9 @@ Partial Public Class MainForm
         Me.Label86 = New System.Windows.Forms.Label
         Me.SecondPrizeNumber = New System.Windows.Forms.TextBox
         Me.Label85 = New System.Windows.Forms.Label
-        Me.FirstPrizeNumber = New System.Windows.Forms.TextBox
+        Me.FirstPrizeNumberB = New System.Windows.Forms.TextBox
         Me.Label84 = New System.Windows.Forms.Label
-        Me.SET11 = New System.Windows.Forms.TextBox
+        Me.FirstPrizeNumberA = New System.Windows.Forms.TextBox
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.topRaftingContainer.SuspendLayout()
         Me.MenuStrip1.SuspendLayout()
@@ -1248,7 +1248,7 @@ Partial Public Class MainForm
         'GroupBox1
         '
         Me.GroupBox1.BackColor = System.Drawing.SystemColors.Info
-        Me.GroupBox1.Controls.Add(Me.SET11)
+        Me.GroupBox1.Controls.Add(Me.FirstPrizeNumberA)
         Me.GroupBox1.Controls.Add(Me.FourthPrizeNumberB)
         Me.GroupBox1.Controls.Add(Me.FourthPrizeNumberC)
         Me.GroupBox1.Controls.Add(Me.FourthPrizeNumberA)
@@ -1258,7 +1258,7 @@ Partial Public Class MainForm
         Me.GroupBox1.Controls.Add(Me.Label86)
         Me.GroupBox1.Controls.Add(Me.SecondPrizeNumber)
         Me.GroupBox1.Controls.Add(Me.Label85)
-        Me.GroupBox1.Controls.Add(Me.FirstPrizeNumber)
+        Me.GroupBox1.Controls.Add(Me.FirstPrizeNumberB)
         Me.GroupBox1.Controls.Add(Me.Label84)
         Me.GroupBox1.Font = New System.Drawing.Font("MS UI Gothic", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.GroupBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
@@ -1369,17 +1369,17 @@ Partial Public Class MainForm
         Me.Label85.TabIndex = 2
         Me.Label85.Text = "２等当選番号（下５桁）"
         '
-        'FirstPrizeNumber
+        'FirstPrizeNumberB
         '
-        Me.FirstPrizeNumber.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.FirstPrizeNumber.Location = New System.Drawing.Point(106, 51)
-        Me.FirstPrizeNumber.Margin = New System.Windows.Forms.Padding(3, 1, 3, 1)
-        Me.FirstPrizeNumber.MaxLength = 6
-        Me.FirstPrizeNumber.Name = "FirstPrizeNumber"
-        Me.FirstPrizeNumber.Size = New System.Drawing.Size(87, 23)
-        Me.FirstPrizeNumber.TabIndex = 1
-        Me.FirstPrizeNumber.Text = "470873"
-        Me.FirstPrizeNumber.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.FirstPrizeNumberB.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.FirstPrizeNumberB.Location = New System.Drawing.Point(106, 51)
+        Me.FirstPrizeNumberB.Margin = New System.Windows.Forms.Padding(3, 1, 3, 1)
+        Me.FirstPrizeNumberB.MaxLength = 6
+        Me.FirstPrizeNumberB.Name = "FirstPrizeNumberB"
+        Me.FirstPrizeNumberB.Size = New System.Drawing.Size(87, 23)
+        Me.FirstPrizeNumberB.TabIndex = 1
+        Me.FirstPrizeNumberB.Text = "470873"
+        Me.FirstPrizeNumberB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label84
         '
@@ -1392,17 +1392,17 @@ Partial Public Class MainForm
         Me.Label84.TabIndex = 0
         Me.Label84.Text = "１等当選番号（６桁）"
         '
-        'SET11
+        'FirstPrizeNumberA
         '
-        Me.SET11.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.SET11.Location = New System.Drawing.Point(12, 52)
-        Me.SET11.Margin = New System.Windows.Forms.Padding(3, 1, 3, 1)
-        Me.SET11.MaxLength = 6
-        Me.SET11.Name = "SET11"
-        Me.SET11.Size = New System.Drawing.Size(87, 23)
-        Me.SET11.TabIndex = 12
-        Me.SET11.Text = "120767"
-        Me.SET11.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.FirstPrizeNumberA.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.FirstPrizeNumberA.Location = New System.Drawing.Point(12, 52)
+        Me.FirstPrizeNumberA.Margin = New System.Windows.Forms.Padding(3, 1, 3, 1)
+        Me.FirstPrizeNumberA.MaxLength = 6
+        Me.FirstPrizeNumberA.Name = "FirstPrizeNumberA"
+        Me.FirstPrizeNumberA.Size = New System.Drawing.Size(87, 23)
+        Me.FirstPrizeNumberA.TabIndex = 12
+        Me.FirstPrizeNumberA.Text = "120767"
+        Me.FirstPrizeNumberA.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'MainForm
         '
