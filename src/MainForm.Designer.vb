@@ -21,7 +21,7 @@ Partial Public Class MainForm
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents BanTextBox As System.Windows.Forms.TextBox
     Friend WithEvents KumiTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents topRaftingContainer As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents topToolStripPanel As System.Windows.Forms.ToolStripPanel
     Friend WithEvents ComboSelector As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

@@ -8,7 +8,7 @@ Partial Public Class MainForm
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.BanTextBox = New System.Windows.Forms.TextBox
         Me.KumiTextBox = New System.Windows.Forms.TextBox
-        Me.topRaftingContainer = New System.Windows.Forms.ToolStripPanel
+        Me.topToolStripPanel = New System.Windows.Forms.ToolStripPanel
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.ファイルToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -122,7 +122,7 @@ Partial Public Class MainForm
         Me.Label84 = New System.Windows.Forms.Label
         Me.FirstPrizeNumberA = New System.Windows.Forms.TextBox
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.topRaftingContainer.SuspendLayout()
+        Me.topToolStripPanel.SuspendLayout()
         Me.MenuStrip1.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
@@ -156,12 +156,12 @@ Partial Public Class MainForm
         Me.KumiTextBox.TabIndex = 2
         Me.KumiTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'topRaftingContainer
+        'topToolStripPanel
         '
-        Me.topRaftingContainer.Controls.Add(Me.MenuStrip1)
-        Me.topRaftingContainer.Dock = System.Windows.Forms.DockStyle.Top
-        Me.topRaftingContainer.Margin = New System.Windows.Forms.Padding(0, 0, 0, 1)
-        Me.topRaftingContainer.Name = "topRaftingContainer"
+        Me.topToolStripPanel.Controls.Add(Me.MenuStrip1)
+        Me.topToolStripPanel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.topToolStripPanel.Margin = New System.Windows.Forms.Padding(0, 0, 0, 1)
+        Me.topToolStripPanel.Name = "topToolStripPanel"
         '
         'MenuStrip1
         '
@@ -1504,7 +1504,7 @@ Partial Public Class MainForm
         Me.Controls.Add(Me.ComboSelector)
         Me.Controls.Add(Me.KumiTextBox)
         Me.Controls.Add(Me.BanTextBox)
-        Me.Controls.Add(Me.topRaftingContainer)
+        Me.Controls.Add(Me.topToolStripPanel)
         Me.Controls.Add(Me.Label54)
         Me.Controls.Add(Me.Label70)
         Me.Controls.Add(Me.PictureBox1)
@@ -1513,8 +1513,8 @@ Partial Public Class MainForm
         Me.Name = "MainForm"
         Me.Text = "New Year greeting postcard number check System"
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.topRaftingContainer.ResumeLayout(False)
-        Me.topRaftingContainer.PerformLayout()
+        Me.topToolStripPanel.ResumeLayout(False)
+        Me.topToolStripPanel.PerformLayout()
         Me.MenuStrip1.ResumeLayout(False)
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
