@@ -129,7 +129,7 @@ Partial Public Class MainForm
         '
         'PictureBox1
         '
-        Me.PictureBox1.Image = My.Resources.MyResources.File00031
+        Me.PictureBox1.Image = My.Resources.MyResources.Postcard
         Me.PictureBox1.Location = New System.Drawing.Point(17, 118)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(278, 416)
@@ -175,7 +175,7 @@ Partial Public Class MainForm
         'ファイルToolStripMenuItem
         '
         Me.ファイルToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1})
-        Me.ファイルToolStripMenuItem.Image = My.Resources.MyResources.File00031
+        Me.ファイルToolStripMenuItem.Image = My.Resources.MyResources.Postcard
         Me.ファイルToolStripMenuItem.Name = "ファイルToolStripMenuItem"
         Me.ファイルToolStripMenuItem.Text = "ファイル(&F)"
         '

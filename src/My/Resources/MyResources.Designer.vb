@@ -41,9 +41,9 @@ Namespace My.Resources
         '''<summary>
         '''  System.Drawing.Bitmap 型のローカライズされたリソースを検索します。
         '''</summary>
-        Public ReadOnly Property File00031() As System.Drawing.Bitmap
+        Public ReadOnly Property Postcard() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("File00031", resCulture)
+                Dim obj As Object = ResourceManager.GetObject("Postcard", resCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
