@@ -17,8 +17,7 @@ Namespace My.Resources
         Public ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resMgr, Nothing) Then
-                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("WindowsApplication1.MyResources", GetType(MyResources).Assembly)
-                    resMgr = temp
+                    resMgr = New Global.System.Resources.ResourceManager("WindowsApplication1.MyResources", GetType(MyResources).Assembly)
                 End If
                 Return resMgr
             End Get
@@ -43,8 +42,7 @@ Namespace My.Resources
         '''</summary>
         Public ReadOnly Property Postcard() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("Postcard", resCulture)
-                Return CType(obj, System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("Postcard", resCulture), System.Drawing.Bitmap)
             End Get
         End Property
     End Module
