@@ -20,7 +20,7 @@ Partial Public Class MainForm
             MsgBox("おめでとうございます。この番号は1等に当選しています。")
             ' The counter text must hold a number. The sum is written back as text, so "3" becomes
             ' "4".
-            OneTextBox.Text = OneTextBox.Text + 1D
+            OneTextBox.Text = OneTextBox.Text + 1
             Exit Sub
         End If
         '二等
@@ -29,7 +29,7 @@ Partial Public Class MainForm
             RichNotes.Text = ""
             RichNotes.Text = "2等に当選しました。ゆっくりしたい宿泊券、デジタルカメラ、アニバーサリーギフト(ファミリーコース)、アニバーサリーギフト(パーソナルコース)、アニバーサリーギフト(ラグジュアリーコース)の中から１点をお選びいただきます。"
             MsgBox("おめでとうございます。この番号は2等に当選しています。")
-            TwoTextBox.Text = TwoTextBox.Text + 1D
+            TwoTextBox.Text = TwoTextBox.Text + 1
             Exit Sub
         End If
         '3等
@@ -40,7 +40,7 @@ Partial Public Class MainForm
             RichNotes.Text = ""
             RichNotes.Text = "3等に当選しました。商品は地域の特産品小包(1個) となります。"
             MsgBox("おめでとうございます。この番号は3等に当選しています。")
-            TrTextBox.Text = TrTextBox.Text + 1D
+            TrTextBox.Text = TrTextBox.Text + 1
             Exit Sub
         End If
         '4等
@@ -52,7 +52,7 @@ Partial Public Class MainForm
             RichNotes.Text = ""
             RichNotes.Text = "4等に当選しました。商品はお年玉切手シートとなります。"
             MsgBox("おめでとうございます。この番号は4等に当選しています。")
-            FoTextBox.Text = FoTextBox.Text + 1D
+            FoTextBox.Text = FoTextBox.Text + 1
             Exit Sub
         End If
         '外れ
@@ -60,7 +60,7 @@ Partial Public Class MainForm
         RichNotes.Text = ""
         RichNotes.Text = "残念ですが落選です。これに懲りず、来年こそはきっと当選するでしょう。なお、その際には是非、年賀はがきを連番で100万枚購入してくださいね。必ず当たります！"
         MsgBox("残念でした。落選となりました。（＞＿＜）")
-        RaTextBox.Text = RaTextBox.Text + 1D
+        RaTextBox.Text = RaTextBox.Text + 1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
